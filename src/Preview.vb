@@ -19,9 +19,11 @@ Public Class Preview
 		Try
 			streamToPrint = New StreamReader("C:\mine.txt")
 			printFont = New Font("Arial", 10)
-			' Stream and font must be set before this, since assigning the document makes the
-			' preview render pages, which reads both.
+			' Stream and font must be set before this, since invalidating the preview makes it
+			' lay out the pages again, which reads both.
 			PPreview.Document = PrintDocument1
+			PPreview.InvalidatePreview()
+			PPreview.Invalidate()
 		Catch ex As Exception
 			MessageBox.Show(ex.Message)
 		End Try

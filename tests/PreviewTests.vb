@@ -1,0 +1,26 @@
+Public Class PreviewTests
+
+	' The Print Preview click, as the window joins it: C:\mine.txt in the working directory,
+	' laid out on the default printer's pages.
+	<Theory>
+	<InlineData(3, 1)>
+	<InlineData(130, 3)>
+	Public Sub PrintPreviewLaysTheFileOutPageAfterPage(lineCount As Integer, pageCount As Integer)
+		Dim dir = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+		Directory.CreateDirectory(dir)
+		Directory.SetCurrentDirectory(dir)
+		File.WriteAllLines("C:\mine.txt", Enumerable.Range(1, lineCount).Select(Function(i) "Line " & i))
+		Using form As New Preview()
+			form.Show()
+			CType(form.Controls.Find("PrintPreview", True)(0), Button).PerformClick()
+			Dim document = CType(form.Controls.Find("PPreview", True)(0), PrintPreviewControl).Document
+			Dim controller As New PreviewPrintController()
+			document.PrintController = controller
+			document.Print()
+			Dim pages = controller.GetPreviewPageInfo()
+			Assert.Equal(pageCount, pages.Length)
+		End Using
+		Directory.Delete(dir, True)
+	End Sub
+
+End Class
