@@ -18,6 +18,7 @@ Public Class Preview
 	Private Sub PrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreview.Click
 		Try
 			streamToPrint = New StreamReader("C:\mine.txt")
+			If Not (printFont Is Nothing) Then printFont.Dispose()
 			printFont = New Font("Arial", 10)
 			' Stream and font must be set before this, since invalidating the preview makes it
 			' lay out the pages again, which reads both.
@@ -56,12 +57,13 @@ Public Class Preview
 		End While
 
 		' If more lines exist, print another page.
-		If Not (line Is Nothing) Then
+		If streamToPrint.Peek() <> -1 Then
 			' The page filled before the file ended; the next call reads on from the same
 			' reader.
 			e.HasMorePages = True
 		Else
 			e.HasMorePages = False
+			streamToPrint.Close()
 		End If
 	End Sub
 
