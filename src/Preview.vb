@@ -24,7 +24,6 @@ Public Class Preview
 			' lay out the pages again, which reads both.
 			PPreview.Document = PrintDocument1
 			PPreview.InvalidatePreview()
-			PPreview.Invalidate()
 		Catch ex As Exception
 			MessageBox.Show(ex.Message)
 		End Try
